@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form2
     Inherits System.Windows.Forms.Form
 
@@ -662,4 +663,53 @@ Partial Class Form2
 
     End Sub
 
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label16 As Label
+    Friend WithEvents ComboBox16 As ComboBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents ComboBox15 As ComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents ComboBox14 As ComboBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents ComboBox13 As ComboBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ComboBox12 As ComboBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents ComboBox11 As ComboBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents ComboBox10 As ComboBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents ComboBox9 As ComboBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents ComboBox8 As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents ComboBox7 As ComboBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ComboBox6 As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents ComboBox5 As ComboBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Label116 As Label
+    Friend WithEvents Label115 As Label
+    Friend WithEvents Label114 As Label
+    Friend WithEvents Label113 As Label
+    Friend WithEvents Label112 As Label
+    Friend WithEvents Label111 As Label
+    Friend WithEvents Label110 As Label
+    Friend WithEvents Label109 As Label
+    Friend WithEvents Label108 As Label
+    Friend WithEvents Label107 As Label
+    Friend WithEvents Label106 As Label
+    Friend WithEvents Label105 As Label
+    Friend WithEvents Label104 As Label
+    Friend WithEvents Label103 As Label
+    Friend WithEvents Label102 As Label
+    Friend WithEvents Label101 As Label
 End Class

@@ -1,8 +1,7 @@
 Namespace My.Resources
 
-    Friend Module Resources
+    Partial Friend Module Resources
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
 
         '''<summary>
         '''  OTCこどもセンパアＳ液 に類似した文字列を検索します。

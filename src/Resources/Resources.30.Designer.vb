@@ -6,14 +6,13 @@ Namespace My.Resources
     '''<summary>
     '''  ローカライズされた文字列などを検索するための、強く型指定されたリソース クラスです。
     '''</summary>
-    Partial Friend NotInheritable Class Resources
+    Partial Friend Module Resources
         
-        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
         
         '''<summary>
         '''  ノイチーム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイチーム() As String
+        Friend ReadOnly Property ノイチーム() As String
             Get
                 Return ResourceManager.GetString("ノイチーム", resourceCulture)
             End Get
@@ -22,7 +21,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイトロジン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイトロジン注() As String
+        Friend ReadOnly Property ノイトロジン注() As String
             Get
                 Return ResourceManager.GetString("ノイトロジン注", resourceCulture)
             End Get
@@ -31,7 +30,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイビタ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイビタ() As String
+        Friend ReadOnly Property ノイビタ() As String
             Get
                 Return ResourceManager.GetString("ノイビタ", resourceCulture)
             End Get
@@ -40,7 +39,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイファン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイファン() As String
+        Friend ReadOnly Property ノイファン() As String
             Get
                 Return ResourceManager.GetString("ノイファン", resourceCulture)
             End Get
@@ -49,7 +48,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイボルミチン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイボルミチン点眼() As String
+        Friend ReadOnly Property ノイボルミチン点眼() As String
             Get
                 Return ResourceManager.GetString("ノイボルミチン点眼", resourceCulture)
             End Get
@@ -58,7 +57,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイメチコール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイメチコール() As String
+        Friend ReadOnly Property ノイメチコール() As String
             Get
                 Return ResourceManager.GetString("ノイメチコール", resourceCulture)
             End Get
@@ -67,7 +66,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイリトール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイリトール() As String
+        Friend ReadOnly Property ノイリトール() As String
             Get
                 Return ResourceManager.GetString("ノイリトール", resourceCulture)
             End Get
@@ -76,7 +75,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイリラーク に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイリラーク() As String
+        Friend ReadOnly Property ノイリラーク() As String
             Get
                 Return ResourceManager.GetString("ノイリラーク", resourceCulture)
             End Get
@@ -85,7 +84,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイロトロピン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイロトロピン() As String
+        Friend ReadOnly Property ノイロトロピン() As String
             Get
                 Return ResourceManager.GetString("ノイロトロピン", resourceCulture)
             End Get
@@ -94,7 +93,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイロトロピン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイロトロピン注() As String
+        Friend ReadOnly Property ノイロトロピン注() As String
             Get
                 Return ResourceManager.GetString("ノイロトロピン注", resourceCulture)
             End Get
@@ -103,7 +102,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノイロビタン配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノイロビタン配合() As String
+        Friend ReadOnly Property ノイロビタン配合() As String
             Get
                 Return ResourceManager.GetString("ノイロビタン配合", resourceCulture)
             End Get
@@ -112,7 +111,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノウリアスト に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノウリアスト() As String
+        Friend ReadOnly Property ノウリアスト() As String
             Get
                 Return ResourceManager.GetString("ノウリアスト", resourceCulture)
             End Get
@@ -121,7 +120,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノーゼア に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノーゼア() As String
+        Friend ReadOnly Property ノーゼア() As String
             Get
                 Return ResourceManager.GetString("ノーゼア", resourceCulture)
             End Get
@@ -130,7 +129,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノードマントローチ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノードマントローチ() As String
+        Friend ReadOnly Property ノードマントローチ() As String
             Get
                 Return ResourceManager.GetString("ノードマントローチ", resourceCulture)
             End Get
@@ -139,7 +138,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノービア に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノービア() As String
+        Friend ReadOnly Property ノービア() As String
             Get
                 Return ResourceManager.GetString("ノービア", resourceCulture)
             End Get
@@ -148,7 +147,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノーベルバール静注用 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノーベルバール静注用() As String
+        Friend ReadOnly Property ノーベルバール静注用() As String
             Get
                 Return ResourceManager.GetString("ノーベルバール静注用", resourceCulture)
             End Get
@@ -157,7 +156,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノーマルン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノーマルン() As String
+        Friend ReadOnly Property ノーマルン() As String
             Get
                 Return ResourceManager.GetString("ノーマルン", resourceCulture)
             End Get
@@ -166,7 +165,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノーモサング点滴静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノーモサング点滴静注() As String
+        Friend ReadOnly Property ノーモサング点滴静注() As String
             Get
                 Return ResourceManager.GetString("ノーモサング点滴静注", resourceCulture)
             End Get
@@ -175,7 +174,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノーラガード に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノーラガード() As String
+        Friend ReadOnly Property ノーラガード() As String
             Get
                 Return ResourceManager.GetString("ノーラガード", resourceCulture)
             End Get
@@ -184,7 +183,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノキサシン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノキサシン点眼() As String
+        Friend ReadOnly Property ノキサシン点眼() As String
             Get
                 Return ResourceManager.GetString("ノキサシン点眼", resourceCulture)
             End Get
@@ -193,7 +192,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノギテカン塩酸塩三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノギテカン塩酸塩三角() As String
+        Friend ReadOnly Property ノギテカン塩酸塩三角() As String
             Get
                 Return ResourceManager.GetString("ノギテカン塩酸塩三角", resourceCulture)
             End Get
@@ -202,7 +201,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノギロン軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノギロン軟膏() As String
+        Friend ReadOnly Property ノギロン軟膏() As String
             Get
                 Return ResourceManager.GetString("ノギロン軟膏", resourceCulture)
             End Get
@@ -211,7 +210,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノクサフィル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノクサフィル() As String
+        Friend ReadOnly Property ノクサフィル() As String
             Get
                 Return ResourceManager.GetString("ノクサフィル", resourceCulture)
             End Get
@@ -220,7 +219,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノクサフィル三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノクサフィル三角() As String
+        Friend ReadOnly Property ノクサフィル三角() As String
             Get
                 Return ResourceManager.GetString("ノクサフィル三角", resourceCulture)
             End Get
@@ -229,7 +228,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノクサフィル点滴静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノクサフィル点滴静注() As String
+        Friend ReadOnly Property ノクサフィル点滴静注() As String
             Get
                 Return ResourceManager.GetString("ノクサフィル点滴静注", resourceCulture)
             End Get
@@ -238,7 +237,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノクサフィル点滴静注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノクサフィル点滴静注三角() As String
+        Friend ReadOnly Property ノクサフィル点滴静注三角() As String
             Get
                 Return ResourceManager.GetString("ノクサフィル点滴静注三角", resourceCulture)
             End Get
@@ -247,7 +246,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノクスタール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノクスタール() As String
+        Friend ReadOnly Property ノクスタール() As String
             Get
                 Return ResourceManager.GetString("ノクスタール", resourceCulture)
             End Get
@@ -256,7 +255,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノスカピン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノスカピン() As String
+        Friend ReadOnly Property ノスカピン() As String
             Get
                 Return ResourceManager.GetString("ノスカピン", resourceCulture)
             End Get
@@ -265,7 +264,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノスラン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノスラン点眼() As String
+        Friend ReadOnly Property ノスラン点眼() As String
             Get
                 Return ResourceManager.GetString("ノスラン点眼", resourceCulture)
             End Get
@@ -274,7 +273,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノスラン点鼻 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノスラン点鼻() As String
+        Friend ReadOnly Property ノスラン点鼻() As String
             Get
                 Return ResourceManager.GetString("ノスラン点鼻", resourceCulture)
             End Get
@@ -283,7 +282,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノズレン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノズレン() As String
+        Friend ReadOnly Property ノズレン() As String
             Get
                 Return ResourceManager.GetString("ノズレン", resourceCulture)
             End Get
@@ -292,7 +291,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノックビン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノックビン() As String
+        Friend ReadOnly Property ノックビン() As String
             Get
                 Return ResourceManager.GetString("ノックビン", resourceCulture)
             End Get
@@ -301,7 +300,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノトラー に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノトラー() As String
+        Friend ReadOnly Property ノトラー() As String
             Get
                 Return ResourceManager.GetString("ノトラー", resourceCulture)
             End Get
@@ -310,7 +309,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノナコグアルファ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノナコグアルファ() As String
+        Friend ReadOnly Property ノナコグアルファ() As String
             Get
                 Return ResourceManager.GetString("ノナコグアルファ", resourceCulture)
             End Get
@@ -319,7 +318,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノバクトM静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノバクトM静注() As String
+        Friend ReadOnly Property ノバクトM静注() As String
             Get
                 Return ResourceManager.GetString("ノバクトM静注", resourceCulture)
             End Get
@@ -328,7 +327,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノバスタンHI注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノバスタンHI注() As String
+        Friend ReadOnly Property ノバスタンHI注() As String
             Get
                 Return ResourceManager.GetString("ノバスタンHI注", resourceCulture)
             End Get
@@ -337,7 +336,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノバミン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノバミン() As String
+        Friend ReadOnly Property ノバミン() As String
             Get
                 Return ResourceManager.GetString("ノバミン", resourceCulture)
             End Get
@@ -346,7 +345,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノバミン筋注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノバミン筋注() As String
+        Friend ReadOnly Property ノバミン筋注() As String
             Get
                 Return ResourceManager.GetString("ノバミン筋注", resourceCulture)
             End Get
@@ -355,7 +354,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノバントロン注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノバントロン注三角() As String
+        Friend ReadOnly Property ノバントロン注三角() As String
             Get
                 Return ResourceManager.GetString("ノバントロン注三角", resourceCulture)
             End Get
@@ -364,7 +363,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノピコール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノピコール() As String
+        Friend ReadOnly Property ノピコール() As String
             Get
                 Return ResourceManager.GetString("ノピコール", resourceCulture)
             End Get
@@ -373,7 +372,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノフキサン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノフキサン() As String
+        Friend ReadOnly Property ノフキサン() As String
             Get
                 Return ResourceManager.GetString("ノフキサン", resourceCulture)
             End Get
@@ -382,7 +381,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノブフェン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノブフェン() As String
+        Friend ReadOnly Property ノブフェン() As String
             Get
                 Return ResourceManager.GetString("ノブフェン", resourceCulture)
             End Get
@@ -391,7 +390,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノフロキサン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノフロキサン() As String
+        Friend ReadOnly Property ノフロキサン() As String
             Get
                 Return ResourceManager.GetString("ノフロキサン", resourceCulture)
             End Get
@@ -400,7 +399,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノフロキサン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノフロキサン点眼() As String
+        Friend ReadOnly Property ノフロキサン点眼() As String
             Get
                 Return ResourceManager.GetString("ノフロキサン点眼", resourceCulture)
             End Get
@@ -409,7 +408,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノフロ点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノフロ点眼() As String
+        Friend ReadOnly Property ノフロ点眼() As String
             Get
                 Return ResourceManager.GetString("ノフロ点眼", resourceCulture)
             End Get
@@ -418,7 +417,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノベルジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノベルジン() As String
+        Friend ReadOnly Property ノベルジン() As String
             Get
                 Return ResourceManager.GetString("ノベルジン", resourceCulture)
             End Get
@@ -427,7 +426,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノボエイト静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノボエイト静注() As String
+        Friend ReadOnly Property ノボエイト静注() As String
             Get
                 Return ResourceManager.GetString("ノボエイト静注", resourceCulture)
             End Get
@@ -436,7 +435,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノボサーティーン静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノボサーティーン静注() As String
+        Friend ReadOnly Property ノボサーティーン静注() As String
             Get
                 Return ResourceManager.GetString("ノボサーティーン静注", resourceCulture)
             End Get
@@ -445,7 +444,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノボセブンHI静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノボセブンHI静注() As String
+        Friend ReadOnly Property ノボセブンHI静注() As String
             Get
                 Return ResourceManager.GetString("ノボセブンHI静注", resourceCulture)
             End Get
@@ -454,7 +453,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノボラピッド注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノボラピッド注() As String
+        Friend ReadOnly Property ノボラピッド注() As String
             Get
                 Return ResourceManager.GetString("ノボラピッド注", resourceCulture)
             End Get
@@ -463,7 +462,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノボリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノボリン() As String
+        Friend ReadOnly Property ノボリン() As String
             Get
                 Return ResourceManager.GetString("ノボリン", resourceCulture)
             End Get
@@ -472,7 +471,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノリトレン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノリトレン() As String
+        Friend ReadOnly Property ノリトレン() As String
             Get
                 Return ResourceManager.GetString("ノリトレン", resourceCulture)
             End Get
@@ -481,7 +480,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノリニールＴ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノリニールＴ() As String
+        Friend ReadOnly Property ノリニールＴ() As String
             Get
                 Return ResourceManager.GetString("ノリニールＴ", resourceCulture)
             End Get
@@ -490,7 +489,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルアドレナリン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルアドレナリン注() As String
+        Friend ReadOnly Property ノルアドレナリン注() As String
             Get
                 Return ResourceManager.GetString("ノルアドレナリン注", resourceCulture)
             End Get
@@ -499,7 +498,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルエチステロン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルエチステロン() As String
+        Friend ReadOnly Property ノルエチステロン() As String
             Get
                 Return ResourceManager.GetString("ノルエチステロン", resourceCulture)
             End Get
@@ -508,7 +507,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルエチステロンメストラノール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルエチステロンメストラノール() As String
+        Friend ReadOnly Property ノルエチステロンメストラノール() As String
             Get
                 Return ResourceManager.GetString("ノルエチステロンメストラノール", resourceCulture)
             End Get
@@ -517,7 +516,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルキシフェン三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルキシフェン三角() As String
+        Friend ReadOnly Property ノルキシフェン三角() As String
             Get
                 Return ResourceManager.GetString("ノルキシフェン三角", resourceCulture)
             End Get
@@ -526,7 +525,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルコットクリーム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルコットクリーム() As String
+        Friend ReadOnly Property ノルコットクリーム() As String
             Get
                 Return ResourceManager.GetString("ノルコットクリーム", resourceCulture)
             End Get
@@ -535,7 +534,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルスパンテープ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルスパンテープ() As String
+        Friend ReadOnly Property ノルスパンテープ() As String
             Get
                 Return ResourceManager.GetString("ノルスパンテープ", resourceCulture)
             End Get
@@ -544,7 +543,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルディトロピン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルディトロピン注() As String
+        Friend ReadOnly Property ノルディトロピン注() As String
             Get
                 Return ResourceManager.GetString("ノルディトロピン注", resourceCulture)
             End Get
@@ -553,7 +552,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルトリプチリン塩酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルトリプチリン塩酸塩() As String
+        Friend ReadOnly Property ノルトリプチリン塩酸塩() As String
             Get
                 Return ResourceManager.GetString("ノルトリプチリン塩酸塩", resourceCulture)
             End Get
@@ -562,7 +561,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルバスク に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルバスク() As String
+        Friend ReadOnly Property ノルバスク() As String
             Get
                 Return ResourceManager.GetString("ノルバスク", resourceCulture)
             End Get
@@ -571,7 +570,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルバデックス三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルバデックス三角() As String
+        Friend ReadOnly Property ノルバデックス三角() As String
             Get
                 Return ResourceManager.GetString("ノルバデックス三角", resourceCulture)
             End Get
@@ -580,7 +579,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルフロキサシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルフロキサシン() As String
+        Friend ReadOnly Property ノルフロキサシン() As String
             Get
                 Return ResourceManager.GetString("ノルフロキサシン", resourceCulture)
             End Get
@@ -589,7 +588,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルフロキサシン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルフロキサシン点眼() As String
+        Friend ReadOnly Property ノルフロキサシン点眼() As String
             Get
                 Return ResourceManager.GetString("ノルフロキサシン点眼", resourceCulture)
             End Get
@@ -598,7 +597,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルペース に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルペース() As String
+        Friend ReadOnly Property ノルペース() As String
             Get
                 Return ResourceManager.GetString("ノルペース", resourceCulture)
             End Get
@@ -607,7 +606,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルモナール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルモナール() As String
+        Friend ReadOnly Property ノルモナール() As String
             Get
                 Return ResourceManager.GetString("ノルモナール", resourceCulture)
             End Get
@@ -616,7 +615,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノルレボ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノルレボ() As String
+        Friend ReadOnly Property ノルレボ() As String
             Get
                 Return ResourceManager.GetString("ノルレボ", resourceCulture)
             End Get
@@ -625,7 +624,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノンソル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノンソル() As String
+        Friend ReadOnly Property ノンソル() As String
             Get
                 Return ResourceManager.GetString("ノンソル", resourceCulture)
             End Get
@@ -634,7 +633,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノンタス に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノンタス() As String
+        Friend ReadOnly Property ノンタス() As String
             Get
                 Return ResourceManager.GetString("ノンタス", resourceCulture)
             End Get
@@ -643,7 +642,7 @@ Namespace My.Resources
         '''<summary>
         '''  ノンネルブ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ノンネルブ() As String
+        Friend ReadOnly Property ノンネルブ() As String
             Get
                 Return ResourceManager.GetString("ノンネルブ", resourceCulture)
             End Get
@@ -652,7 +651,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーキストン配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーキストン配合() As String
+        Friend ReadOnly Property パーキストン配合() As String
             Get
                 Return ResourceManager.GetString("パーキストン配合", resourceCulture)
             End Get
@@ -661,7 +660,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーキネス に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーキネス() As String
+        Friend ReadOnly Property パーキネス() As String
             Get
                 Return ResourceManager.GetString("パーキネス", resourceCulture)
             End Get
@@ -670,7 +669,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーキン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーキン() As String
+        Friend ReadOnly Property パーキン() As String
             Get
                 Return ResourceManager.GetString("パーキン", resourceCulture)
             End Get
@@ -679,7 +678,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーサビブ静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーサビブ静注() As String
+        Friend ReadOnly Property パーサビブ静注() As String
             Get
                 Return ResourceManager.GetString("パーサビブ静注", resourceCulture)
             End Get
@@ -688,7 +687,7 @@ Namespace My.Resources
         '''<summary>
         '''  パージェタ点滴静注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パージェタ点滴静注三角() As String
+        Friend ReadOnly Property パージェタ点滴静注三角() As String
             Get
                 Return ResourceManager.GetString("パージェタ点滴静注三角", resourceCulture)
             End Get
@@ -697,7 +696,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハーセプチン注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハーセプチン注三角() As String
+        Friend ReadOnly Property ハーセプチン注三角() As String
             Get
                 Return ResourceManager.GetString("ハーセプチン注三角", resourceCulture)
             End Get
@@ -706,7 +705,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーセリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーセリン() As String
+        Friend ReadOnly Property パーセリン() As String
             Get
                 Return ResourceManager.GetString("パーセリン", resourceCulture)
             End Get
@@ -715,7 +714,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハーネシップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハーネシップ() As String
+        Friend ReadOnly Property ハーネシップ() As String
             Get
                 Return ResourceManager.GetString("ハーネシップ", resourceCulture)
             End Get
@@ -724,7 +723,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハーフジゴキシンＫＹ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハーフジゴキシンＫＹ() As String
+        Friend ReadOnly Property ハーフジゴキシンＫＹ() As String
             Get
                 Return ResourceManager.GetString("ハーフジゴキシンＫＹ", resourceCulture)
             End Get
@@ -733,7 +732,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハーボニー配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハーボニー配合() As String
+        Friend ReadOnly Property ハーボニー配合() As String
             Get
                 Return ResourceManager.GetString("ハーボニー配合", resourceCulture)
             End Get
@@ -742,7 +741,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハーユロン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハーユロン() As String
+        Friend ReadOnly Property ハーユロン() As String
             Get
                 Return ResourceManager.GetString("ハーユロン", resourceCulture)
             End Get
@@ -751,7 +750,7 @@ Namespace My.Resources
         '''<summary>
         '''  パールキット に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パールキット() As String
+        Friend ReadOnly Property パールキット() As String
             Get
                 Return ResourceManager.GetString("パールキット", resourceCulture)
             End Get
@@ -760,7 +759,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーロデル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーロデル() As String
+        Friend ReadOnly Property パーロデル() As String
             Get
                 Return ResourceManager.GetString("パーロデル", resourceCulture)
             End Get
@@ -769,7 +768,7 @@ Namespace My.Resources
         '''<summary>
         '''  パーロミン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パーロミン() As String
+        Friend ReadOnly Property パーロミン() As String
             Get
                 Return ResourceManager.GetString("パーロミン", resourceCulture)
             End Get
@@ -778,7 +777,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイアグラ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイアグラ() As String
+        Friend ReadOnly Property バイアグラ() As String
             Get
                 Return ResourceManager.GetString("バイアグラ", resourceCulture)
             End Get
@@ -787,7 +786,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイアスピリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイアスピリン() As String
+        Friend ReadOnly Property バイアスピリン() As String
             Get
                 Return ResourceManager.GetString("バイアスピリン", resourceCulture)
             End Get
@@ -796,7 +795,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイアミン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイアミン() As String
+        Friend ReadOnly Property ハイアミン() As String
             Get
                 Return ResourceManager.GetString("ハイアミン", resourceCulture)
             End Get
@@ -805,7 +804,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイアラージン外用液 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイアラージン外用液() As String
+        Friend ReadOnly Property ハイアラージン外用液() As String
             Get
                 Return ResourceManager.GetString("ハイアラージン外用液", resourceCulture)
             End Get
@@ -814,7 +813,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイアラージン軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイアラージン軟膏() As String
+        Friend ReadOnly Property ハイアラージン軟膏() As String
             Get
                 Return ResourceManager.GetString("ハイアラージン軟膏", resourceCulture)
             End Get
@@ -823,7 +822,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイイータン三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイイータン三角() As String
+        Friend ReadOnly Property ハイイータン三角() As String
             Get
                 Return ResourceManager.GetString("ハイイータン三角", resourceCulture)
             End Get
@@ -832,7 +831,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイエッタ皮下注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイエッタ皮下注() As String
+        Friend ReadOnly Property バイエッタ皮下注() As String
             Get
                 Return ResourceManager.GetString("バイエッタ皮下注", resourceCulture)
             End Get
@@ -841,7 +840,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイオゲン静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイオゲン静注() As String
+        Friend ReadOnly Property バイオゲン静注() As String
             Get
                 Return ResourceManager.GetString("バイオゲン静注", resourceCulture)
             End Get
@@ -850,7 +849,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイカムチン注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイカムチン注三角() As String
+        Friend ReadOnly Property ハイカムチン注三角() As String
             Get
                 Return ResourceManager.GetString("ハイカムチン注三角", resourceCulture)
             End Get
@@ -859,7 +858,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイカリック輸液 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイカリック輸液() As String
+        Friend ReadOnly Property ハイカリック輸液() As String
             Get
                 Return ResourceManager.GetString("ハイカリック輸液", resourceCulture)
             End Get
@@ -868,7 +867,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイカロン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイカロン() As String
+        Friend ReadOnly Property バイカロン() As String
             Get
                 Return ResourceManager.GetString("バイカロン", resourceCulture)
             End Get
@@ -877,7 +876,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイキュービア皮下注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイキュービア皮下注() As String
+        Friend ReadOnly Property ハイキュービア皮下注() As String
             Get
                 Return ResourceManager.GetString("ハイキュービア皮下注", resourceCulture)
             End Get
@@ -886,7 +885,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイクロット配合静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイクロット配合静注() As String
+        Friend ReadOnly Property バイクロット配合静注() As String
             Get
                 Return ResourceManager.GetString("バイクロット配合静注", resourceCulture)
             End Get
@@ -895,7 +894,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイコバール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイコバール() As String
+        Friend ReadOnly Property ハイコバール() As String
             Get
                 Return ResourceManager.GetString("ハイコバール", resourceCulture)
             End Get
@@ -904,7 +903,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイシー に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイシー() As String
+        Friend ReadOnly Property ハイシー() As String
             Get
                 Return ResourceManager.GetString("ハイシー", resourceCulture)
             End Get
@@ -913,7 +912,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイシジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイシジン() As String
+        Friend ReadOnly Property ハイシジン() As String
             Get
                 Return ResourceManager.GetString("ハイシジン", resourceCulture)
             End Get
@@ -922,7 +921,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイシップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイシップ() As String
+        Friend ReadOnly Property ハイシップ() As String
             Get
                 Return ResourceManager.GetString("ハイシップ", resourceCulture)
             End Get
@@ -931,7 +930,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイシリンＧ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイシリンＧ() As String
+        Friend ReadOnly Property バイシリンＧ() As String
             Get
                 Return ResourceManager.GetString("バイシリンＧ", resourceCulture)
             End Get
@@ -940,7 +939,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイセチンＰ軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイセチンＰ軟膏() As String
+        Friend ReadOnly Property ハイセチンＰ軟膏() As String
             Get
                 Return ResourceManager.GetString("ハイセチンＰ軟膏", resourceCulture)
             End Get
@@ -949,7 +948,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイセチン膣錠 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイセチン膣錠() As String
+        Friend ReadOnly Property ハイセチン膣錠() As String
             Get
                 Return ResourceManager.GetString("ハイセチン膣錠", resourceCulture)
             End Get
@@ -958,7 +957,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイゼット に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイゼット() As String
+        Friend ReadOnly Property ハイゼット() As String
             Get
                 Return ResourceManager.GetString("ハイゼット", resourceCulture)
             End Get
@@ -967,7 +966,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイセレニン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイセレニン() As String
+        Friend ReadOnly Property ハイセレニン() As String
             Get
                 Return ResourceManager.GetString("ハイセレニン", resourceCulture)
             End Get
@@ -976,7 +975,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイゼントラ皮下注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイゼントラ皮下注() As String
+        Friend ReadOnly Property ハイゼントラ皮下注() As String
             Get
                 Return ResourceManager.GetString("ハイゼントラ皮下注", resourceCulture)
             End Get
@@ -985,7 +984,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイダキシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイダキシン() As String
+        Friend ReadOnly Property バイダキシン() As String
             Get
                 Return ResourceManager.GetString("バイダキシン", resourceCulture)
             End Get
@@ -994,7 +993,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイチオール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイチオール() As String
+        Friend ReadOnly Property ハイチオール() As String
             Get
                 Return ResourceManager.GetString("ハイチオール", resourceCulture)
             End Get
@@ -1003,7 +1002,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイツエキシン三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイツエキシン三角() As String
+        Friend ReadOnly Property ハイツエキシン三角() As String
             Get
                 Return ResourceManager.GetString("ハイツエキシン三角", resourceCulture)
             End Get
@@ -1012,7 +1011,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイデシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイデシン() As String
+        Friend ReadOnly Property ハイデシン() As String
             Get
                 Return ResourceManager.GetString("ハイデシン", resourceCulture)
             End Get
@@ -1021,7 +1020,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイデルマートクリーム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイデルマートクリーム() As String
+        Friend ReadOnly Property ハイデルマートクリーム() As String
             Get
                 Return ResourceManager.GetString("ハイデルマートクリーム", resourceCulture)
             End Get
@@ -1030,7 +1029,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイトコバミンＭ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイトコバミンＭ() As String
+        Friend ReadOnly Property ハイトコバミンＭ() As String
             Get
                 Return ResourceManager.GetString("ハイトコバミンＭ", resourceCulture)
             End Get
@@ -1039,7 +1038,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイトラシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイトラシン() As String
+        Friend ReadOnly Property ハイトラシン() As String
             Get
                 Return ResourceManager.GetString("ハイトラシン", resourceCulture)
             End Get
@@ -1048,7 +1047,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイドレア三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイドレア三角() As String
+        Friend ReadOnly Property ハイドレア三角() As String
             Get
                 Return ResourceManager.GetString("ハイドレア三角", resourceCulture)
             End Get
@@ -1057,7 +1056,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイナス に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイナス() As String
+        Friend ReadOnly Property バイナス() As String
             Get
                 Return ResourceManager.GetString("バイナス", resourceCulture)
             End Get
@@ -1066,7 +1065,7 @@ Namespace My.Resources
         '''<summary>
         '''  パイナップル茎搾汁精製物 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パイナップル茎搾汁精製物() As String
+        Friend ReadOnly Property パイナップル茎搾汁精製物() As String
             Get
                 Return ResourceManager.GetString("パイナップル茎搾汁精製物", resourceCulture)
             End Get
@@ -1075,7 +1074,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイニュース に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイニュース() As String
+        Friend ReadOnly Property ハイニュース() As String
             Get
                 Return ResourceManager.GetString("ハイニュース", resourceCulture)
             End Get
@@ -1084,7 +1083,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイニロード に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイニロード() As String
+        Friend ReadOnly Property バイニロード() As String
             Get
                 Return ResourceManager.GetString("バイニロード", resourceCulture)
             End Get
@@ -1093,7 +1092,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイノウサンキュウトウ排膿散及湯 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイノウサンキュウトウ排膿散及湯() As String
+        Friend ReadOnly Property ハイノウサンキュウトウ排膿散及湯() As String
             Get
                 Return ResourceManager.GetString("ハイノウサンキュウトウ排膿散及湯", resourceCulture)
             End Get
@@ -1102,7 +1101,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイパジールコーワ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイパジールコーワ() As String
+        Friend ReadOnly Property ハイパジールコーワ() As String
             Get
                 Return ResourceManager.GetString("ハイパジールコーワ", resourceCulture)
             End Get
@@ -1111,7 +1110,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイパジールコーワ点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイパジールコーワ点眼() As String
+        Friend ReadOnly Property ハイパジールコーワ点眼() As String
             Get
                 Return ResourceManager.GetString("ハイパジールコーワ点眼", resourceCulture)
             End Get
@@ -1120,7 +1119,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイフィル透析剤 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイフィル透析剤() As String
+        Friend ReadOnly Property バイフィル透析剤() As String
             Get
                 Return ResourceManager.GetString("バイフィル透析剤", resourceCulture)
             End Get
@@ -1129,7 +1128,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイフスタン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイフスタン() As String
+        Friend ReadOnly Property ハイフスタン() As String
             Get
                 Return ResourceManager.GetString("ハイフスタン", resourceCulture)
             End Get
@@ -1138,7 +1137,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイフル配合顆粒 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイフル配合顆粒() As String
+        Friend ReadOnly Property ハイフル配合顆粒() As String
             Get
                 Return ResourceManager.GetString("ハイフル配合顆粒", resourceCulture)
             End Get
@@ -1147,7 +1146,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイプレアミン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイプレアミン注() As String
+        Friend ReadOnly Property ハイプレアミン注() As String
             Get
                 Return ResourceManager.GetString("ハイプレアミン注", resourceCulture)
             End Get
@@ -1156,7 +1155,7 @@ Namespace My.Resources
         '''<summary>
         '''  パイペラック に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パイペラック() As String
+        Friend ReadOnly Property パイペラック() As String
             Get
                 Return ResourceManager.GetString("パイペラック", resourceCulture)
             End Get
@@ -1165,7 +1164,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイペン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイペン() As String
+        Friend ReadOnly Property ハイペン() As String
             Get
                 Return ResourceManager.GetString("ハイペン", resourceCulture)
             End Get
@@ -1174,7 +1173,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイポピロン外用 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイポピロン外用() As String
+        Friend ReadOnly Property ハイポピロン外用() As String
             Get
                 Return ResourceManager.GetString("ハイポピロン外用", resourceCulture)
             End Get
@@ -1183,7 +1182,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイボン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイボン() As String
+        Friend ReadOnly Property ハイボン() As String
             Get
                 Return ResourceManager.GetString("ハイボン", resourceCulture)
             End Get
@@ -1192,7 +1191,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイミカード に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイミカード() As String
+        Friend ReadOnly Property バイミカード() As String
             Get
                 Return ResourceManager.GetString("バイミカード", resourceCulture)
             End Get
@@ -1201,7 +1200,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイミジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイミジン() As String
+        Friend ReadOnly Property ハイミジン() As String
             Get
                 Return ResourceManager.GetString("ハイミジン", resourceCulture)
             End Get
@@ -1210,7 +1209,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイモ貝母 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイモ貝母() As String
+        Friend ReadOnly Property バイモ貝母() As String
             Get
                 Return ResourceManager.GetString("バイモ貝母", resourceCulture)
             End Get
@@ -1219,7 +1218,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイヤスタ三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイヤスタ三角() As String
+        Friend ReadOnly Property ハイヤスタ三角() As String
             Get
                 Return ResourceManager.GetString("ハイヤスタ三角", resourceCulture)
             End Get
@@ -1228,7 +1227,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイラップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイラップ() As String
+        Friend ReadOnly Property バイラップ() As String
             Get
                 Return ResourceManager.GetString("バイラップ", resourceCulture)
             End Get
@@ -1237,7 +1236,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイラブ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイラブ() As String
+        Friend ReadOnly Property バイラブ() As String
             Get
                 Return ResourceManager.GetString("バイラブ", resourceCulture)
             End Get
@@ -1246,7 +1245,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハイリース懸濁内服用 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハイリース懸濁内服用() As String
+        Friend ReadOnly Property ハイリース懸濁内服用() As String
             Get
                 Return ResourceManager.GetString("ハイリース懸濁内服用", resourceCulture)
             End Get
@@ -1255,7 +1254,7 @@ Namespace My.Resources
         '''<summary>
         '''  バイロテンシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バイロテンシン() As String
+        Friend ReadOnly Property バイロテンシン() As String
             Get
                 Return ResourceManager.GetString("バイロテンシン", resourceCulture)
             End Get
@@ -1264,7 +1263,7 @@ Namespace My.Resources
         '''<summary>
         '''  バウロ含嗽用 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バウロ含嗽用() As String
+        Friend ReadOnly Property バウロ含嗽用() As String
             Get
                 Return ResourceManager.GetString("バウロ含嗽用", resourceCulture)
             End Get
@@ -1273,7 +1272,7 @@ Namespace My.Resources
         '''<summary>
         '''  パオスクレー内痔核内注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パオスクレー内痔核内注() As String
+        Friend ReadOnly Property パオスクレー内痔核内注() As String
             Get
                 Return ResourceManager.GetString("パオスクレー内痔核内注", resourceCulture)
             End Get
@@ -1282,7 +1281,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハオプラ点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハオプラ点眼() As String
+        Friend ReadOnly Property ハオプラ点眼() As String
             Get
                 Return ResourceManager.GetString("ハオプラ点眼", resourceCulture)
             End Get
@@ -1291,7 +1290,7 @@ Namespace My.Resources
         '''<summary>
         '''  バカンピシリン塩酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バカンピシリン塩酸塩() As String
+        Friend ReadOnly Property バカンピシリン塩酸塩() As String
             Get
                 Return ResourceManager.GetString("バカンピシリン塩酸塩", resourceCulture)
             End Get
@@ -1300,7 +1299,7 @@ Namespace My.Resources
         '''<summary>
         '''  パキシル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パキシル() As String
+        Friend ReadOnly Property パキシル() As String
             Get
                 Return ResourceManager.GetString("パキシル", resourceCulture)
             End Get
@@ -1309,7 +1308,7 @@ Namespace My.Resources
         '''<summary>
         '''  バキソ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バキソ() As String
+        Friend ReadOnly Property バキソ() As String
             Get
                 Return ResourceManager.GetString("バキソ", resourceCulture)
             End Get
@@ -1318,7 +1317,7 @@ Namespace My.Resources
         '''<summary>
         '''  パキソナール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パキソナール() As String
+        Friend ReadOnly Property パキソナール() As String
             Get
                 Return ResourceManager.GetString("パキソナール", resourceCulture)
             End Get
@@ -1327,7 +1326,7 @@ Namespace My.Resources
         '''<summary>
         '''  バキソ坐剤 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バキソ坐剤() As String
+        Friend ReadOnly Property バキソ坐剤() As String
             Get
                 Return ResourceManager.GetString("バキソ坐剤", resourceCulture)
             End Get
@@ -1336,7 +1335,7 @@ Namespace My.Resources
         '''<summary>
         '''  バキソ軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バキソ軟膏() As String
+        Friend ReadOnly Property バキソ軟膏() As String
             Get
                 Return ResourceManager.GetString("バキソ軟膏", resourceCulture)
             End Get
@@ -1345,7 +1344,7 @@ Namespace My.Resources
         '''<summary>
         '''  パキロビッド に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パキロビッド() As String
+        Friend ReadOnly Property パキロビッド() As String
             Get
                 Return ResourceManager.GetString("パキロビッド", resourceCulture)
             End Get
@@ -1354,7 +1353,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクガ麦芽 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクガ麦芽() As String
+        Friend ReadOnly Property バクガ麦芽() As String
             Get
                 Return ResourceManager.GetString("バクガ麦芽", resourceCulture)
             End Get
@@ -1363,7 +1362,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクシダール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクシダール() As String
+        Friend ReadOnly Property バクシダール() As String
             Get
                 Return ResourceManager.GetString("バクシダール", resourceCulture)
             End Get
@@ -1372,7 +1371,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクシダール点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクシダール点眼() As String
+        Friend ReadOnly Property バクシダール点眼() As String
             Get
                 Return ResourceManager.GetString("バクシダール点眼", resourceCulture)
             End Get
@@ -1381,7 +1380,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクスミー点鼻 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクスミー点鼻() As String
+        Friend ReadOnly Property バクスミー点鼻() As String
             Get
                 Return ResourceManager.GetString("バクスミー点鼻", resourceCulture)
             End Get
@@ -1390,7 +1389,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハクセリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハクセリン() As String
+        Friend ReadOnly Property ハクセリン() As String
             Get
                 Return ResourceManager.GetString("ハクセリン", resourceCulture)
             End Get
@@ -1399,7 +1398,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクタ配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクタ配合() As String
+        Friend ReadOnly Property バクタ配合() As String
             Get
                 Return ResourceManager.GetString("バクタ配合", resourceCulture)
             End Get
@@ -1408,7 +1407,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクトラミン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクトラミン注() As String
+        Friend ReadOnly Property バクトラミン注() As String
             Get
                 Return ResourceManager.GetString("バクトラミン注", resourceCulture)
             End Get
@@ -1417,7 +1416,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクトラミン配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクトラミン配合() As String
+        Friend ReadOnly Property バクトラミン配合() As String
             Get
                 Return ResourceManager.GetString("バクトラミン配合", resourceCulture)
             End Get
@@ -1426,7 +1425,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクトロバン鼻腔用軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクトロバン鼻腔用軟膏() As String
+        Friend ReadOnly Property バクトロバン鼻腔用軟膏() As String
             Get
                 Return ResourceManager.GetString("バクトロバン鼻腔用軟膏", resourceCulture)
             End Get
@@ -1435,7 +1434,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクニュバンス水性懸濁注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクニュバンス水性懸濁注() As String
+        Friend ReadOnly Property バクニュバンス水性懸濁注() As String
             Get
                 Return ResourceManager.GetString("バクニュバンス水性懸濁注", resourceCulture)
             End Get
@@ -1444,7 +1443,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクファミル点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクファミル点眼() As String
+        Friend ReadOnly Property バクファミル点眼() As String
             Get
                 Return ResourceManager.GetString("バクファミル点眼", resourceCulture)
             End Get
@@ -1453,7 +1452,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクフォーゼ静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクフォーゼ静注() As String
+        Friend ReadOnly Property バクフォーゼ静注() As String
             Get
                 Return ResourceManager.GetString("バクフォーゼ静注", resourceCulture)
             End Get
@@ -1462,7 +1461,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクモンドウトウ麦門冬湯 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクモンドウトウ麦門冬湯() As String
+        Friend ReadOnly Property バクモンドウトウ麦門冬湯() As String
             Get
                 Return ResourceManager.GetString("バクモンドウトウ麦門冬湯", resourceCulture)
             End Get
@@ -1471,7 +1470,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクモンドウ麦門冬 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクモンドウ麦門冬() As String
+        Friend ReadOnly Property バクモンドウ麦門冬() As String
             Get
                 Return ResourceManager.GetString("バクモンドウ麦門冬", resourceCulture)
             End Get
@@ -1480,7 +1479,7 @@ Namespace My.Resources
         '''<summary>
         '''  パクリタキセル注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パクリタキセル注三角() As String
+        Friend ReadOnly Property パクリタキセル注三角() As String
             Get
                 Return ResourceManager.GetString("パクリタキセル注三角", resourceCulture)
             End Get
@@ -1489,7 +1488,7 @@ Namespace My.Resources
         '''<summary>
         '''  バクロフェン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バクロフェン() As String
+        Friend ReadOnly Property バクロフェン() As String
             Get
                 Return ResourceManager.GetString("バクロフェン", resourceCulture)
             End Get
@@ -1498,7 +1497,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハケロン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハケロン() As String
+        Friend ReadOnly Property ハケロン() As String
             Get
                 Return ResourceManager.GetString("ハケロン", resourceCulture)
             End Get
@@ -1507,7 +1506,7 @@ Namespace My.Resources
         '''<summary>
         '''  パシーフ三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パシーフ三角() As String
+        Friend ReadOnly Property パシーフ三角() As String
             Get
                 Return ResourceManager.GetString("パシーフ三角", resourceCulture)
             End Get
@@ -1516,7 +1515,7 @@ Namespace My.Resources
         '''<summary>
         '''  バシトラシンフラジオマイシン硫酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バシトラシンフラジオマイシン硫酸塩() As String
+        Friend ReadOnly Property バシトラシンフラジオマイシン硫酸塩() As String
             Get
                 Return ResourceManager.GetString("バシトラシンフラジオマイシン硫酸塩", resourceCulture)
             End Get
@@ -1525,7 +1524,7 @@ Namespace My.Resources
         '''<summary>
         '''  バシトラシン硫酸フラジオマイシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バシトラシン硫酸フラジオマイシン() As String
+        Friend ReadOnly Property バシトラシン硫酸フラジオマイシン() As String
             Get
                 Return ResourceManager.GetString("バシトラシン硫酸フラジオマイシン", resourceCulture)
             End Get
@@ -1534,7 +1533,7 @@ Namespace My.Resources
         '''<summary>
         '''  バシリキシマブ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バシリキシマブ() As String
+        Friend ReadOnly Property バシリキシマブ() As String
             Get
                 Return ResourceManager.GetString("バシリキシマブ", resourceCulture)
             End Get
@@ -1543,7 +1542,7 @@ Namespace My.Resources
         '''<summary>
         '''  パシル点滴静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パシル点滴静注() As String
+        Friend ReadOnly Property パシル点滴静注() As String
             Get
                 Return ResourceManager.GetString("パシル点滴静注", resourceCulture)
             End Get
@@ -1552,7 +1551,7 @@ Namespace My.Resources
         '''<summary>
         '''  パシレオチドパモ酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パシレオチドパモ酸塩() As String
+        Friend ReadOnly Property パシレオチドパモ酸塩() As String
             Get
                 Return ResourceManager.GetString("パシレオチドパモ酸塩", resourceCulture)
             End Get
@@ -1561,7 +1560,7 @@ Namespace My.Resources
         '''<summary>
         '''  バスクロジル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バスクロジル() As String
+        Friend ReadOnly Property バスクロジル() As String
             Get
                 Return ResourceManager.GetString("バスクロジル", resourceCulture)
             End Get
@@ -1570,7 +1569,7 @@ Namespace My.Resources
         '''<summary>
         '''  パズクロス点滴静注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パズクロス点滴静注() As String
+        Friend ReadOnly Property パズクロス点滴静注() As String
             Get
                 Return ResourceManager.GetString("パズクロス点滴静注", resourceCulture)
             End Get
@@ -1579,7 +1578,7 @@ Namespace My.Resources
         '''<summary>
         '''  パスターゼＳＡ配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パスターゼＳＡ配合() As String
+        Friend ReadOnly Property パスターゼＳＡ配合() As String
             Get
                 Return ResourceManager.GetString("パスターゼＳＡ配合", resourceCulture)
             End Get
@@ -1588,7 +1587,7 @@ Namespace My.Resources
         '''<summary>
         '''  バスタレルＦ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バスタレルＦ() As String
+        Friend ReadOnly Property バスタレルＦ() As String
             Get
                 Return ResourceManager.GetString("バスタレルＦ", resourceCulture)
             End Get
@@ -1597,7 +1596,7 @@ Namespace My.Resources
         '''<summary>
         '''  パスタロンクリーム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パスタロンクリーム() As String
+        Friend ReadOnly Property パスタロンクリーム() As String
             Get
                 Return ResourceManager.GetString("パスタロンクリーム", resourceCulture)
             End Get
@@ -1606,7 +1605,7 @@ Namespace My.Resources
         '''<summary>
         '''  パスタロンソフト軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パスタロンソフト軟膏() As String
+        Friend ReadOnly Property パスタロンソフト軟膏() As String
             Get
                 Return ResourceManager.GetString("パスタロンソフト軟膏", resourceCulture)
             End Get
@@ -1615,7 +1614,7 @@ Namespace My.Resources
         '''<summary>
         '''  パスタロンローション に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パスタロンローション() As String
+        Friend ReadOnly Property パスタロンローション() As String
             Get
                 Return ResourceManager.GetString("パスタロンローション", resourceCulture)
             End Get
@@ -1624,7 +1623,7 @@ Namespace My.Resources
         '''<summary>
         '''  パスタロン軟膏 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パスタロン軟膏() As String
+        Friend ReadOnly Property パスタロン軟膏() As String
             Get
                 Return ResourceManager.GetString("パスタロン軟膏", resourceCulture)
             End Get
@@ -1633,7 +1632,7 @@ Namespace My.Resources
         '''<summary>
         '''  バスティーン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バスティーン() As String
+        Friend ReadOnly Property バスティーン() As String
             Get
                 Return ResourceManager.GetString("バスティーン", resourceCulture)
             End Get
@@ -1642,7 +1641,7 @@ Namespace My.Resources
         '''<summary>
         '''  パステルハップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パステルハップ() As String
+        Friend ReadOnly Property パステルハップ() As String
             Get
                 Return ResourceManager.GetString("パステルハップ", resourceCulture)
             End Get
@@ -1651,7 +1650,7 @@ Namespace My.Resources
         '''<summary>
         '''  パステル温感 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パステル温感() As String
+        Friend ReadOnly Property パステル温感() As String
             Get
                 Return ResourceManager.GetString("パステル温感", resourceCulture)
             End Get
@@ -1660,7 +1659,7 @@ Namespace My.Resources
         '''<summary>
         '''  バスドリンＦ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バスドリンＦ() As String
+        Friend ReadOnly Property バスドリンＦ() As String
             Get
                 Return ResourceManager.GetString("バスドリンＦ", resourceCulture)
             End Get
@@ -1669,7 +1668,7 @@ Namespace My.Resources
         '''<summary>
         '''  パズフロキサシンメシル酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パズフロキサシンメシル酸塩() As String
+        Friend ReadOnly Property パズフロキサシンメシル酸塩() As String
             Get
                 Return ResourceManager.GetString("パズフロキサシンメシル酸塩", resourceCulture)
             End Get
@@ -1678,7 +1677,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハスレン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハスレン() As String
+        Friend ReadOnly Property ハスレン() As String
             Get
                 Return ResourceManager.GetString("ハスレン", resourceCulture)
             End Get
@@ -1687,7 +1686,7 @@ Namespace My.Resources
         '''<summary>
         '''  パゼアジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パゼアジン() As String
+        Friend ReadOnly Property パゼアジン() As String
             Get
                 Return ResourceManager.GetString("パゼアジン", resourceCulture)
             End Get
@@ -1696,7 +1695,7 @@ Namespace My.Resources
         '''<summary>
         '''  バゼドキシフェン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バゼドキシフェン() As String
+        Friend ReadOnly Property バゼドキシフェン() As String
             Get
                 Return ResourceManager.GetString("バゼドキシフェン", resourceCulture)
             End Get
@@ -1705,7 +1704,7 @@ Namespace My.Resources
         '''<summary>
         '''  バゼドキシフェン酢酸塩 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バゼドキシフェン酢酸塩() As String
+        Friend ReadOnly Property バゼドキシフェン酢酸塩() As String
             Get
                 Return ResourceManager.GetString("バゼドキシフェン酢酸塩", resourceCulture)
             End Get
@@ -1714,7 +1713,7 @@ Namespace My.Resources
         '''<summary>
         '''  パセトシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パセトシン() As String
+        Friend ReadOnly Property パセトシン() As String
             Get
                 Return ResourceManager.GetString("パセトシン", resourceCulture)
             End Get
@@ -1723,7 +1722,7 @@ Namespace My.Resources
         '''<summary>
         '''  バソゴリンＳ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バソゴリンＳ() As String
+        Friend ReadOnly Property バソゴリンＳ() As String
             Get
                 Return ResourceManager.GetString("バソゴリンＳ", resourceCulture)
             End Get
@@ -1732,7 +1731,7 @@ Namespace My.Resources
         '''<summary>
         '''  パゾパニブ塩酸塩三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パゾパニブ塩酸塩三角() As String
+        Friend ReadOnly Property パゾパニブ塩酸塩三角() As String
             Get
                 Return ResourceManager.GetString("パゾパニブ塩酸塩三角", resourceCulture)
             End Get
@@ -1741,7 +1740,7 @@ Namespace My.Resources
         '''<summary>
         '''  バソプレシン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バソプレシン() As String
+        Friend ReadOnly Property バソプレシン() As String
             Get
                 Return ResourceManager.GetString("バソプレシン", resourceCulture)
             End Get
@@ -1750,7 +1749,7 @@ Namespace My.Resources
         '''<summary>
         '''  バソメット に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バソメット() As String
+        Friend ReadOnly Property バソメット() As String
             Get
                 Return ResourceManager.GetString("バソメット", resourceCulture)
             End Get
@@ -1759,7 +1758,7 @@ Namespace My.Resources
         '''<summary>
         '''  バソラックス に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バソラックス() As String
+        Friend ReadOnly Property バソラックス() As String
             Get
                 Return ResourceManager.GetString("バソラックス", resourceCulture)
             End Get
@@ -1768,7 +1767,7 @@ Namespace My.Resources
         '''<summary>
         '''  バソレーターテープ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バソレーターテープ() As String
+        Friend ReadOnly Property バソレーターテープ() As String
             Get
                 Return ResourceManager.GetString("バソレーターテープ", resourceCulture)
             End Get
@@ -1777,7 +1776,7 @@ Namespace My.Resources
         '''<summary>
         '''  バダデュスタット に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バダデュスタット() As String
+        Friend ReadOnly Property バダデュスタット() As String
             Get
                 Return ResourceManager.GetString("バダデュスタット", resourceCulture)
             End Get
@@ -1786,7 +1785,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハタナジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハタナジン() As String
+        Friend ReadOnly Property ハタナジン() As String
             Get
                 Return ResourceManager.GetString("ハタナジン", resourceCulture)
             End Get
@@ -1795,7 +1794,7 @@ Namespace My.Resources
         '''<summary>
         '''  パタノール点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パタノール点眼() As String
+        Friend ReadOnly Property パタノール点眼() As String
             Get
                 Return ResourceManager.GetString("パタノール点眼", resourceCulture)
             End Get
@@ -1804,7 +1803,7 @@ Namespace My.Resources
         '''<summary>
         '''  バチール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バチール() As String
+        Friend ReadOnly Property バチール() As String
             Get
                 Return ResourceManager.GetString("バチール", resourceCulture)
             End Get
@@ -1813,7 +1812,7 @@ Namespace My.Resources
         '''<summary>
         '''  パチシランナトリウム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パチシランナトリウム() As String
+        Friend ReadOnly Property パチシランナトリウム() As String
             Get
                 Return ResourceManager.GetString("パチシランナトリウム", resourceCulture)
             End Get
@@ -1822,7 +1821,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハチミジオウガン八味地黄丸 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハチミジオウガン八味地黄丸() As String
+        Friend ReadOnly Property ハチミジオウガン八味地黄丸() As String
             Get
                 Return ResourceManager.GetString("ハチミジオウガン八味地黄丸", resourceCulture)
             End Get
@@ -1831,7 +1830,7 @@ Namespace My.Resources
         '''<summary>
         '''  パチュナ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パチュナ() As String
+        Friend ReadOnly Property パチュナ() As String
             Get
                 Return ResourceManager.GetString("パチュナ", resourceCulture)
             End Get
@@ -1840,7 +1839,7 @@ Namespace My.Resources
         '''<summary>
         '''  パチロマーソルビテクスカルシウム に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パチロマーソルビテクスカルシウム() As String
+        Friend ReadOnly Property パチロマーソルビテクスカルシウム() As String
             Get
                 Return ResourceManager.GetString("パチロマーソルビテクスカルシウム", resourceCulture)
             End Get
@@ -1849,7 +1848,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハッカ薄荷 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハッカ薄荷() As String
+        Friend ReadOnly Property ハッカ薄荷() As String
             Get
                 Return ResourceManager.GetString("ハッカ薄荷", resourceCulture)
             End Get
@@ -1858,7 +1857,7 @@ Namespace My.Resources
         '''<summary>
         '''  バッサミン配合 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バッサミン配合() As String
+        Friend ReadOnly Property バッサミン配合() As String
             Get
                 Return ResourceManager.GetString("バッサミン配合", resourceCulture)
             End Get
@@ -1867,7 +1866,7 @@ Namespace My.Resources
         '''<summary>
         '''  バッサミン配合Ａ８１ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バッサミン配合Ａ８１() As String
+        Friend ReadOnly Property バッサミン配合Ａ８１() As String
             Get
                 Return ResourceManager.GetString("バッサミン配合Ａ８１", resourceCulture)
             End Get
@@ -1876,7 +1875,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハップスターＩＤ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハップスターＩＤ() As String
+        Friend ReadOnly Property ハップスターＩＤ() As String
             Get
                 Return ResourceManager.GetString("ハップスターＩＤ", resourceCulture)
             End Get
@@ -1885,7 +1884,7 @@ Namespace My.Resources
         '''<summary>
         '''  バップフォー に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バップフォー() As String
+        Friend ReadOnly Property バップフォー() As String
             Get
                 Return ResourceManager.GetString("バップフォー", resourceCulture)
             End Get
@@ -1894,7 +1893,7 @@ Namespace My.Resources
         '''<summary>
         '''  バップベリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バップベリン() As String
+        Friend ReadOnly Property バップベリン() As String
             Get
                 Return ResourceManager.GetString("バップベリン", resourceCulture)
             End Get
@@ -1903,7 +1902,7 @@ Namespace My.Resources
         '''<summary>
         '''  パッペンＫパップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パッペンＫパップ() As String
+        Friend ReadOnly Property パッペンＫパップ() As String
             Get
                 Return ResourceManager.GetString("パッペンＫパップ", resourceCulture)
             End Get
@@ -1912,7 +1911,7 @@ Namespace My.Resources
         '''<summary>
         '''  パテルテープ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パテルテープ() As String
+        Friend ReadOnly Property パテルテープ() As String
             Get
                 Return ResourceManager.GetString("パテルテープ", resourceCulture)
             End Get
@@ -1921,7 +1920,7 @@ Namespace My.Resources
         '''<summary>
         '''  パトコン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パトコン() As String
+        Friend ReadOnly Property パトコン() As String
             Get
                 Return ResourceManager.GetString("パトコン", resourceCulture)
             End Get
@@ -1930,7 +1929,7 @@ Namespace My.Resources
         '''<summary>
         '''  パドセブ点滴静注三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パドセブ点滴静注三角() As String
+        Friend ReadOnly Property パドセブ点滴静注三角() As String
             Get
                 Return ResourceManager.GetString("パドセブ点滴静注三角", resourceCulture)
             End Get
@@ -1939,7 +1938,7 @@ Namespace My.Resources
         '''<summary>
         '''  ハドドリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property ハドドリン() As String
+        Friend ReadOnly Property ハドドリン() As String
             Get
                 Return ResourceManager.GetString("ハドドリン", resourceCulture)
             End Get
@@ -1948,7 +1947,7 @@ Namespace My.Resources
         '''<summary>
         '''  パドパリン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パドパリン() As String
+        Friend ReadOnly Property パドパリン() As String
             Get
                 Return ResourceManager.GetString("パドパリン", resourceCulture)
             End Get
@@ -1957,7 +1956,7 @@ Namespace My.Resources
         '''<summary>
         '''  パドラセン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パドラセン() As String
+        Friend ReadOnly Property パドラセン() As String
             Get
                 Return ResourceManager.GetString("パドラセン", resourceCulture)
             End Get
@@ -1966,7 +1965,7 @@ Namespace My.Resources
         '''<summary>
         '''  バトラフェン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バトラフェン() As String
+        Friend ReadOnly Property バトラフェン() As String
             Get
                 Return ResourceManager.GetString("バトラフェン", resourceCulture)
             End Get
@@ -1975,7 +1974,7 @@ Namespace My.Resources
         '''<summary>
         '''  バトラフェン外用 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バトラフェン外用() As String
+        Friend ReadOnly Property バトラフェン外用() As String
             Get
                 Return ResourceManager.GetString("バトラフェン外用", resourceCulture)
             End Get
@@ -1984,7 +1983,7 @@ Namespace My.Resources
         '''<summary>
         '''  バトロキソビン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バトロキソビン() As String
+        Friend ReadOnly Property バトロキソビン() As String
             Get
                 Return ResourceManager.GetString("バトロキソビン", resourceCulture)
             End Get
@@ -1993,7 +1992,7 @@ Namespace My.Resources
         '''<summary>
         '''  バナール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バナール() As String
+        Friend ReadOnly Property バナール() As String
             Get
                 Return ResourceManager.GetString("バナール", resourceCulture)
             End Get
@@ -2002,7 +2001,7 @@ Namespace My.Resources
         '''<summary>
         '''  バナールＮ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バナールＮ() As String
+        Friend ReadOnly Property バナールＮ() As String
             Get
                 Return ResourceManager.GetString("バナールＮ", resourceCulture)
             End Get
@@ -2011,7 +2010,7 @@ Namespace My.Resources
         '''<summary>
         '''  バナセファン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バナセファン() As String
+        Friend ReadOnly Property バナセファン() As String
             Get
                 Return ResourceManager.GetString("バナセファン", resourceCulture)
             End Get
@@ -2020,7 +2019,7 @@ Namespace My.Resources
         '''<summary>
         '''  パナピジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パナピジン() As String
+        Friend ReadOnly Property パナピジン() As String
             Get
                 Return ResourceManager.GetString("パナピジン", resourceCulture)
             End Get
@@ -2029,7 +2028,7 @@ Namespace My.Resources
         '''<summary>
         '''  バナリントップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バナリントップ() As String
+        Friend ReadOnly Property バナリントップ() As String
             Get
                 Return ResourceManager.GetString("バナリントップ", resourceCulture)
             End Get
@@ -2038,7 +2037,7 @@ Namespace My.Resources
         '''<summary>
         '''  パナルジン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パナルジン() As String
+        Friend ReadOnly Property パナルジン() As String
             Get
                 Return ResourceManager.GetString("パナルジン", resourceCulture)
             End Get
@@ -2047,7 +2046,7 @@ Namespace My.Resources
         '''<summary>
         '''  バナン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バナン() As String
+        Friend ReadOnly Property バナン() As String
             Get
                 Return ResourceManager.GetString("バナン", resourceCulture)
             End Get
@@ -2056,7 +2055,7 @@ Namespace My.Resources
         '''<summary>
         '''  パニツムマブ三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パニツムマブ三角() As String
+        Friend ReadOnly Property パニツムマブ三角() As String
             Get
                 Return ResourceManager.GetString("パニツムマブ三角", resourceCulture)
             End Get
@@ -2065,7 +2064,7 @@ Namespace My.Resources
         '''<summary>
         '''  バニプレビル に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バニプレビル() As String
+        Friend ReadOnly Property バニプレビル() As String
             Get
                 Return ResourceManager.GetString("バニプレビル", resourceCulture)
             End Get
@@ -2074,7 +2073,7 @@ Namespace My.Resources
         '''<summary>
         '''  バニヘップ に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property バニヘップ() As String
+        Friend ReadOnly Property バニヘップ() As String
             Get
                 Return ResourceManager.GetString("バニヘップ", resourceCulture)
             End Get
@@ -2083,7 +2082,7 @@ Namespace My.Resources
         '''<summary>
         '''  パニペネムベタミプロン に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パニペネムベタミプロン() As String
+        Friend ReadOnly Property パニペネムベタミプロン() As String
             Get
                 Return ResourceManager.GetString("パニペネムベタミプロン", resourceCulture)
             End Get
@@ -2092,7 +2091,7 @@ Namespace My.Resources
         '''<summary>
         '''  パニマイシン注 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パニマイシン注() As String
+        Friend ReadOnly Property パニマイシン注() As String
             Get
                 Return ResourceManager.GetString("パニマイシン注", resourceCulture)
             End Get
@@ -2101,7 +2100,7 @@ Namespace My.Resources
         '''<summary>
         '''  パニマイシン点眼 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パニマイシン点眼() As String
+        Friend ReadOnly Property パニマイシン点眼() As String
             Get
                 Return ResourceManager.GetString("パニマイシン点眼", resourceCulture)
             End Get
@@ -2110,7 +2109,7 @@ Namespace My.Resources
         '''<summary>
         '''  パノビノスタット乳酸塩三角 に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パノビノスタット乳酸塩三角() As String
+        Friend ReadOnly Property パノビノスタット乳酸塩三角() As String
             Get
                 Return ResourceManager.GetString("パノビノスタット乳酸塩三角", resourceCulture)
             End Get
@@ -2119,10 +2118,10 @@ Namespace My.Resources
         '''<summary>
         '''  パパコール に類似した文字列を検索します。
         '''</summary>
-        Friend Shared ReadOnly Property パパコール() As String
+        Friend ReadOnly Property パパコール() As String
             Get
                 Return ResourceManager.GetString("パパコール", resourceCulture)
             End Get
         End Property
-    End Class
+    End Module
 End Namespace

@@ -5,9 +5,8 @@ Imports System
 
 Namespace My.Resources
     
-    Friend Module Resources
+    Partial Friend Module Resources
         
-        Private resourceCulture As Global.System.Globalization.CultureInfo
         
         '''<summary>
         '''  ボアラクリーム に類似した型付きのローカリズされた文字列を検索します。

@@ -5,9 +5,8 @@ Imports System
 
 Namespace My.Resources
     
-    Friend Module Resources
+    Partial Friend Module Resources
         
-        Private resourceCulture As Global.System.Globalization.CultureInfo
         
         '''<summary>
         '''  Looks up a localized string similar to 銀翹散ギンギョウサン.

@@ -7,9 +7,8 @@ Namespace My.Resources
     '''<summary>
     '''  厳密に型指定されたリソース クラス、ローカライズされた文字列などを検索するためのものです。
     '''</summary>
-    Friend Module Resources
+    Partial Friend Module Resources
         
-        Private resourceCulture As Global.System.Globalization.CultureInfo
         
         '''<summary>
         '''  OTCベンザブロックトローチ に類似したローカライズされた文字列を検索します。
