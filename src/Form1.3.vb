@@ -86,6 +86,25 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The dictionary search: every product name, then every generic name, that contains the
+    ''' widened text of TextBox1 goes to ListBox1.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        TextBox1.Text = StrConv(TextBox1.Text, VbStrConv.Wide)
+        ListBox1.Items.Clear()
+        For Each names As ListBox In {ListBox2, ListBox3}
+            For Each item In names.Items
+                If item.ToString.Contains(TextBox1.Text) Then
+                    ListBox1.Items.Add(item)
+                End If
+            Next
+        Next
+        If ListBox1.Items.Count = 0 Then
+            MessageBox.Show("検索条件に合致する薬剤が見つかりませんでした。")
+        End If
+    End Sub
+
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         If ListBox4.SelectedIndex <> -1 Then
             ' Nothing checks for duplicates, so the same item can be added more than once.

@@ -469,5 +469,81 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The data folder goes to TextBox0, and the slot names saved in its List file go back to the
+    ''' three label rows, before the slots are looked up and coloured as after 薬剤設定.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TextBox0.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        If My.Computer.FileSystem.FileExists(TextBox0.Text & "\OkusuriZiten\List") Then
+            Dim names() As String = My.Computer.FileSystem.ReadAllText(TextBox0.Text & "\OkusuriZiten\List").Split(",")
+            For i = 1 To 16
+                Panel1.Controls("Label" & (100 + i)).Text = names(i - 1)
+                GroupBox6.Controls("Label" & (200 + i)).Text = names(i - 1)
+                Controls("Label" & (300 + i)).Text = names(i - 1)
+            Next
+        End If
+        Button14_Click(Me, e)
+        Button6_Click(Me, e)
+        Button10_Click(Me, e)
+        Button11_Click(Me, e)
+    End Sub
+
+    ''' <summary>
+    ''' TextBox100 gets the data record of the medicine named in TextBox12, or "" where there is
+    ''' none.
+    ''' </summary>
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        TextBox100.Text = If(My.Resources.ResourceManager.GetString(TextBox12.Text), "")
+    End Sub
+
+    ''' <summary>
+    ''' Fills TextBox101 to TextBox116 with "name,generic name,category" for the slot names in
+    ''' Label101 to Label116. The records are read directly, so TextBox100 keeps the record of the
+    ''' medicine on show.
+    ''' </summary>
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        For i = 1 To 16
+            Dim name As String = Panel1.Controls("Label" & (100 + i)).Text
+            Dim slotText As String = ""
+            If name <> "" Then
+                Dim record As String = My.Resources.ResourceManager.GetString(name)
+                If record Is Nothing Then
+                    slotText = name & ",,"
+                Else
+                    Dim fields() As String = record.Split("@")
+                    slotText = name & "," & fields(0) & "," & fields(2)
+                End If
+            End If
+            Controls("TextBox" & (100 + i)).Text = slotText
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Colours the dictionary's slots Label101 to Label116 by the rules of Button10_Click, for the
+    ''' medicine shown in TextBox2.
+    ''' </summary>
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        For i = 1 To 16
+            Dim slot As Label = Panel1.Controls("Label" & (100 + i))
+            slot.ForeColor = Color.Black
+            If slot.Text = "" Then
+                slot.BackColor = Color.Gray
+            ElseIf TextBox100.Text = "" OrElse TextBox2.Text = "" Then
+                slot.BackColor = SystemColors.Control
+            Else
+                Dim aryText0() As String = TextBox100.Text.Split("@")
+                Dim category As String = "、" & Controls("TextBox" & (100 + i)).Text.Split(",")(2) & "、"
+                If ("、" & aryText0(5) & "、").Contains(category) Then
+                    slot.BackColor = Color.Red
+                    slot.ForeColor = Color.White
+                ElseIf ("、" & aryText0(6) & "、").Contains(category) Then
+                    slot.BackColor = Color.Yellow
+                Else
+                    slot.BackColor = Color.LightCyan
+                End If
+            End If
+        Next
+    End Sub
 
 End Class
