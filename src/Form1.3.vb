@@ -105,6 +105,102 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The dictionary's details for the medicine selected in ListBox1, with the interaction
+    ''' markers coloured as in ListBox4_SelectedIndexChanged; then the slots are coloured for it.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        TextBox2.Text = ""
+        TextBox3.Text = ""
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        RichTextBox2.Text = ""
+        RichTextBox1.Text = ""
+        If ListBox1.SelectedIndex <> -1 Then
+            TextBox12.Text = ListBox1.SelectedItem
+            Button12_Click(ListBox1, e)
+            If TextBox100.Text <> "" Then
+                Dim fields() = TextBox100.Text.Split("@")
+                TextBox2.Text = ListBox1.SelectedItem
+                TextBox3.Text = fields(0)
+                TextBox4.Text = fields(1)
+                TextBox5.Text = fields(2)
+                RichTextBox2.Text = fields(3)
+                RichTextBox1.Text = fields(4)
+                RichTextBox1.ForeColor = Color.Black
+                For Each marker In {"【併用禁忌】", "【併用注意】", "【外科的処置注意】"}
+                    Dim j As Integer = RichTextBox1.Text.IndexOf(marker)
+                    Do While j <> -1
+                        RichTextBox1.Select(j, marker.Length)
+                        RichTextBox1.SelectionColor = If(marker = "【併用注意】", Color.Blue, Color.Red)
+                        j = RichTextBox1.Text.IndexOf(marker, j + 1)
+                    Loop
+                Next
+                RichTextBox1.Select(0, 0)
+            End If
+        End If
+        Button6_Click(ListBox1, e)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the notes of the loaded patient, which Button13_Click saves with the medicines.
+    ''' </summary>
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        Form3.ShowDialog()
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        MoveSelectedMedicine(-1)
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        MoveSelectedMedicine(1)
+    End Sub
+
+    ''' <summary>
+    ''' Moves the selected ListBox5 entry by the given number of places and keeps it selected, so
+    ''' that Button13_Click saves the new order.
+    ''' </summary>
+    Private Sub MoveSelectedMedicine(places As Integer)
+        Dim i As Integer = ListBox5.SelectedIndex
+        Dim medicine = ListBox5.Items(i)
+        ListBox5.Items.RemoveAt(i)
+        ListBox5.Items.Insert(i + places, medicine)
+        ListBox5.SelectedIndex = i + places
+    End Sub
+
+    ''' <summary>
+    ''' Lists each pair of the patient's medicines where the interactions field of one names the
+    ''' other or the other's generic name.
+    ''' </summary>
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        Dim pairs As New List(Of String)
+        For i = 0 To ListBox5.Items.Count - 2
+            For j = i + 1 To ListBox5.Items.Count - 1
+                If NamesInInteractions(ListBox5.Items(i), ListBox5.Items(j)) OrElse NamesInInteractions(ListBox5.Items(j), ListBox5.Items(i)) Then
+                    pairs.Add(ListBox5.Items(i) & " ⇔ " & ListBox5.Items(j))
+                End If
+            Next
+        Next
+        If pairs.Count = 0 Then
+            MessageBox.Show("併用注意の組み合わせは見つかりませんでした。", "『併用注意』")
+        Else
+            MessageBox.Show(String.Join(vbCrLf, pairs), "『併用注意』")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' True where the interactions field (field 4) of the medicine's record names the other
+    ''' medicine or the other's generic name (field 0).
+    ''' </summary>
+    Private Function NamesInInteractions(medicine As String, other As String) As Boolean
+        Dim record As String = My.Resources.ResourceManager.GetString(medicine)
+        If record Is Nothing OrElse other = "" Then Return False
+        Dim interactions As String = record.Split("@")(4)
+        Dim otherRecord As String = My.Resources.ResourceManager.GetString(other)
+        Return interactions.Contains(other) OrElse (otherRecord IsNot Nothing AndAlso interactions.Contains(otherRecord.Split("@")(0)))
+    End Function
+
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         If ListBox4.SelectedIndex <> -1 Then
             ' Nothing checks for duplicates, so the same item can be added more than once.
