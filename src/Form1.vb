@@ -524,6 +524,7 @@ Partial Public Class Form1
     ''' medicine shown in TextBox2.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Dim aryText0() As String = TextBox100.Text.Split("@")
         For i = 1 To 16
             Dim slot As Label = Panel1.Controls("Label" & (100 + i))
             slot.ForeColor = Color.Black
@@ -532,7 +533,6 @@ Partial Public Class Form1
             ElseIf TextBox100.Text = "" OrElse TextBox2.Text = "" Then
                 slot.BackColor = SystemColors.Control
             Else
-                Dim aryText0() As String = TextBox100.Text.Split("@")
                 Dim category As String = "、" & Controls("TextBox" & (100 + i)).Text.Split(",")(2) & "、"
                 If ("、" & aryText0(5) & "、").Contains(category) Then
                     slot.BackColor = Color.Red
