@@ -277,8 +277,8 @@ Partial Public Class Form1
                 RichTextBox3.ForeColor = Color.Black
                 If RichTextBox3.TextLength > 5 Then
                     ' Each step compares the 6 characters starting at j - 6, so for a text of
-                    ' length 20 the windows start at 0 through 13.
-                    For j = 6 To RichTextBox3.TextLength - 1
+                    ' length 20 the windows start at 0 through 14.
+                    For j = 6 To RichTextBox3.TextLength
                         If RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用禁忌】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Red
@@ -345,7 +345,7 @@ Partial Public Class Form1
                 RichTextBox3.Text = fields(4)
                 RichTextBox3.ForeColor = Color.Black
                 If RichTextBox3.TextLength > 5 Then
-                    For j = 6 To RichTextBox3.TextLength - 1
+                    For j = 6 To RichTextBox3.TextLength
                         If RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用禁忌】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Red
@@ -460,9 +460,10 @@ Partial Public Class Form1
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' With TextBox0 empty no patient path can be built, so nothing happens.
         If TextBox0.Text <> "" Then
-            ' CChar takes the first character, so only that one is tested. Char.IsDigit also
-            ' accepts full-width digits, which the Narrow conversion below turns half-width.
-            If Char.IsDigit(CChar(TextBox6.Text)) = False Then '入力された文字が数字とは?
+            ' CChar takes the first character, which also rules out an empty entry, and every
+            ' character must be a digit. Char.IsDigit also accepts full-width digits, which the
+            ' Narrow conversion below turns half-width.
+            If Char.IsDigit(CChar(TextBox6.Text)) = False OrElse Array.TrueForAll(TextBox6.Text.ToCharArray(), AddressOf Char.IsDigit) = False Then '入力された文字が数字とは?
                 MessageBox.Show("患者番号欄に入力できるのは『数字』のみです")
                 Exit Sub
             End If
