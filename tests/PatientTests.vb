@@ -87,7 +87,7 @@ Public Class PatientTests
     <Fact>
     Public Sub ANumberThatIsNotDigitsGivesTheMessageAndLoadsNothing()
         Using form = OpenForm1()
-            For Each number In {"a1", ""}
+            For Each number In {"a1", "1a", ""}
                 form.患者管理モードToolStripMenuItem.PerformClick()
                 form.TextBox6.Text = number
                 Assert.Equal({"患者番号欄に入力できるのは『数字』のみです"}, CloseDialogs(DialogResult.OK, Sub() form.Button3.PerformClick()))
