@@ -178,14 +178,14 @@ Partial Public Class Form1
             Button12_Click(Button11, e)
             ' A medicine with no data record is skipped and changes no colours.
             If TextBox100.Text = "" Then Continue For
-            ' The record needs at least seven '@' fields, or aaa1(5) and aaa1(6) throw
+            ' The record needs at least seven '@' fields, or recordFields(5) and recordFields(6) throw
             ' IndexOutOfRangeException.
-            Dim aaa1 As String() = TextBox100.Text.Split("@"c)
+            Dim recordFields As String() = TextBox100.Text.Split("@"c)
             ' Wrapping the list in 、 on both ends lets the Contains calls below match whole items
             ' only. For example, "高血圧、糖尿病" becomes "、高血圧、糖尿病、", which contains "、糖尿病、" but not
             ' "、血圧、".
-            Dim bbb As String = "、" & aaa1(5) & "、" '防おう
-            Dim ccc As String = "、" & aaa1(6) & "、" '要注意
+            Dim notCombinedCategories As String = "、" & recordFields(5) & "、" '防おう
+            Dim careCategories As String = "、" & recordFields(6) & "、" '要注意
 
             '【ST】================================================================【1】
             If Label301.Text = "" Then
@@ -194,16 +194,16 @@ Partial Public Class Form1
             Else
                 ' Each label LabelN pairs with TextBox(N-200); e.g. Label301 with TextBox101 and
                 ' Label316 with TextBox116. Field 2 of the comma list is the key. With fewer than
-                ' three fields, including empty text, aaa2(2) throws.
-                Dim aaa2 As String() = TextBox101.Text.Split(","c)
+                ' three fields, including empty text, slotFields(2) throws.
+                Dim slotFields As String() = TextBox101.Text.Split(","c)
                 ' The match is ordinal substring search on the wrapped key, so a key must equal
                 ' one list item exactly, including case and width.
-                If bbb.ToString().Contains("、" & aaa2(2) & "、") Then
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     ' Red is never taken back within one click. One contraindicated medicine keeps
                     ' the label red whatever later medicines say.
                     Label301.BackColor = Color.Red
                     Label301.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa2(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     ' Yellow may not overwrite Red, but Red may overwrite Yellow, so a mix of
                     ' medicines always shows the stronger mark. HotPink, which this method never
                     ' sets, is kept too.
@@ -217,11 +217,11 @@ Partial Public Class Form1
                 Label302.BackColor = Color.Gray
             Else
                 ' Same rule as Label301, with TextBox102 as the key source.
-                Dim aaa3 As String() = TextBox102.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa3(2) & "、") Then
+                Dim slotFields As String() = TextBox102.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label302.BackColor = Color.Red
                     Label302.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa3(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label302.BackColor <> Color.Red And Label302.BackColor <> Color.HotPink Then
                         Label302.BackColor = Color.Yellow
                     End If
@@ -232,11 +232,11 @@ Partial Public Class Form1
                 Label303.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox103 as the key source.
-                Dim aaa4 As String() = TextBox103.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa4(2) & "、") Then
+                Dim slotFields As String() = TextBox103.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label303.BackColor = Color.Red
                     Label303.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa4(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label303.BackColor <> Color.Red And Label303.BackColor <> Color.HotPink Then
                         Label303.BackColor = Color.Yellow
                     End If
@@ -247,11 +247,11 @@ Partial Public Class Form1
                 Label304.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox104 as the key source.
-                Dim aaa5 As String() = TextBox104.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa5(2) & "、") Then
+                Dim slotFields As String() = TextBox104.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label304.BackColor = Color.Red
                     Label304.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa5(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label304.BackColor <> Color.Red And Label304.BackColor <> Color.HotPink Then
                         Label304.BackColor = Color.Yellow
                     End If
@@ -264,11 +264,11 @@ Partial Public Class Form1
             Else
                 ' The fifth slot, Label305, reads TextBox105; the section headings above name more
                 ' conditions than there are slots.
-                Dim aaa7 As String() = TextBox105.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa7(2) & "、") Then
+                Dim slotFields As String() = TextBox105.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label305.BackColor = Color.Red
                     Label305.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa7(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label305.BackColor <> Color.Red And Label305.BackColor <> Color.HotPink Then
                         Label305.BackColor = Color.Yellow
                     End If
@@ -280,11 +280,11 @@ Partial Public Class Form1
                 Label306.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox106 as the key source.
-                Dim aaa9 As String() = TextBox106.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa9(2) & "、") Then
+                Dim slotFields As String() = TextBox106.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label306.BackColor = Color.Red
                     Label306.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa9(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label306.BackColor <> Color.Red And Label306.BackColor <> Color.HotPink Then
                         Label306.BackColor = Color.Yellow
                     End If
@@ -295,11 +295,11 @@ Partial Public Class Form1
                 Label307.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox107 as the key source.
-                Dim aaa11 As String() = TextBox107.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa11(2) & "、") Then
+                Dim slotFields As String() = TextBox107.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label307.BackColor = Color.Red
                     Label307.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa11(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label307.BackColor <> Color.Red And Label307.BackColor <> Color.HotPink Then
                         Label307.BackColor = Color.Yellow
                     End If
@@ -310,11 +310,11 @@ Partial Public Class Form1
                 Label308.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox108 as the key source.
-                Dim aaa12 As String() = TextBox108.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa12(2) & "、") Then
+                Dim slotFields As String() = TextBox108.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label308.BackColor = Color.Red
                     Label308.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa12(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label308.BackColor <> Color.Red And Label308.BackColor <> Color.HotPink Then
                         Label308.BackColor = Color.Yellow
                     End If
@@ -326,11 +326,11 @@ Partial Public Class Form1
                 Label309.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox109 as the key source.
-                Dim aaa13 As String() = TextBox109.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa13(2) & "、") Then
+                Dim slotFields As String() = TextBox109.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label309.BackColor = Color.Red
                     Label309.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa13(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label309.BackColor <> Color.Red And Label309.BackColor <> Color.HotPink Then
                         Label309.BackColor = Color.Yellow
                     End If
@@ -343,11 +343,11 @@ Partial Public Class Form1
                 Label310.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox110 as the key source.
-                Dim aaa16 As String() = TextBox110.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa16(2) & "、") Then
+                Dim slotFields As String() = TextBox110.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label310.BackColor = Color.Red
                     Label310.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa16(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label310.BackColor <> Color.Red And Label310.BackColor <> Color.HotPink Then
                         Label310.BackColor = Color.Yellow
                     End If
@@ -358,11 +358,11 @@ Partial Public Class Form1
                 Label311.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox111 as the key source.
-                Dim aaa18 As String() = TextBox111.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa18(2) & "、") Then
+                Dim slotFields As String() = TextBox111.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label311.BackColor = Color.Red
                     Label311.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa18(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label311.BackColor <> Color.Red And Label311.BackColor <> Color.HotPink Then
                         Label311.BackColor = Color.Yellow
                     End If
@@ -373,11 +373,11 @@ Partial Public Class Form1
                 Label312.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox112 as the key source.
-                Dim aaa19 As String() = TextBox112.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa19(2) & "、") Then
+                Dim slotFields As String() = TextBox112.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label312.BackColor = Color.Red
                     Label312.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa19(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label312.BackColor <> Color.Red And Label312.BackColor <> Color.HotPink Then
                         Label312.BackColor = Color.Yellow
                     End If
@@ -388,11 +388,11 @@ Partial Public Class Form1
                 Label313.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox113 as the key source.
-                Dim aaa20 As String() = TextBox113.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa20(2) & "、") Then
+                Dim slotFields As String() = TextBox113.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label313.BackColor = Color.Red
                     Label313.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa20(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label313.BackColor <> Color.Red And Label313.BackColor <> Color.HotPink Then
                         Label313.BackColor = Color.Yellow
                     End If
@@ -403,11 +403,11 @@ Partial Public Class Form1
                 Label314.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox114 as the key source.
-                Dim aaa21 As String() = TextBox114.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa21(2) & "、") Then
+                Dim slotFields As String() = TextBox114.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label314.BackColor = Color.Red
                     Label314.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa21(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label314.BackColor <> Color.Red And Label314.BackColor <> Color.HotPink Then
                         Label314.BackColor = Color.Yellow
                     End If
@@ -419,11 +419,11 @@ Partial Public Class Form1
                 Label315.BackColor = Color.Gray
             Else
                 ' Same rule, with TextBox115 as the key source.
-                Dim aaa23 As String() = TextBox115.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa23(2) & "、") Then
+                Dim slotFields As String() = TextBox115.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label315.BackColor = Color.Red
                     Label315.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa23(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label315.BackColor <> Color.Red And Label315.BackColor <> Color.HotPink Then
                         Label315.BackColor = Color.Yellow
                     End If
@@ -435,11 +435,11 @@ Partial Public Class Form1
             Else
                 ' The last slot. Adding a slot means a new label and text box pair in all three
                 ' places: the reset block, the Black reset and this loop.
-                Dim aaa24 As String() = TextBox116.Text.Split(","c)
-                If bbb.ToString().Contains("、" & aaa24(2) & "、") Then
+                Dim slotFields As String() = TextBox116.Text.Split(","c)
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label316.BackColor = Color.Red
                     Label316.ForeColor = Color.White
-                ElseIf ccc.ToString().Contains("、" & aaa24(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     If Label316.BackColor <> Color.Red And Label316.BackColor <> Color.HotPink Then
                         Label316.BackColor = Color.Yellow
                     End If

@@ -159,14 +159,14 @@ Partial Public Class Form1
         ' The memo is split on "@", and fields 5 and 6 hold the two category lists. A non-empty
         ' memo with fewer than seven fields throws IndexOutOfRangeException here, before any slot
         ' has been coloured.
-        Dim aryText0() As String = TextBox100.Text.Split("@") '患者memo
+        Dim recordFields() As String = TextBox100.Text.Split("@") '患者memo
         ' Both lists are wrapped in "、" so that only a whole item can match. For example, the list
         ' "A、BC" becomes "、A、BC、", which contains "、BC、" but not "、B、". Without the outer marks,
         ' the first and last items could never match.
-        Dim Text0 As String = "、" & aryText0(5) & "、"
+        Dim notCombinedCategories As String = "、" & recordFields(5) & "、"
         ' If field 6 is empty, this becomes "、、". It then matches any medicine whose category
         ' field is also empty, so that slot turns yellow.
-        Dim Text1 As String = "、" & aryText0(6) & "、"
+        Dim careCategories As String = "、" & recordFields(6) & "、"
 
         ' The empty check comes before any parsing, so an empty slot never needs a well-formed
         ' category text box.
@@ -181,16 +181,16 @@ Partial Public Class Form1
                 ' The category is the third comma-separated field of the slot's text box, so that
                 ' text needs at least two commas or this line throws. Each label is paired with
                 ' the text box of the same last two digits, for example Label201 with TextBox101.
-                Dim aryText As String() = TextBox101.Text.Split(",") 'お薬カテゴリ
+                Dim slotFields As String() = TextBox101.Text.Split(",") 'お薬カテゴリ
                 ' The first list is tested before the second, so a category that appears in both
                 ' lists is shown red, never yellow. The match is ordinal and case-sensitive, with
                 ' no trimming, so a stray space in either value prevents a match.
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label201.BackColor = Color.Red
                     ' White text is set only together with the red background, to keep it
                     ' readable. Every other colour relies on the black reset above.
                     Label201.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label201.BackColor = Color.Yellow
                 Else
                     Label201.BackColor = Color.LightCyan
@@ -204,11 +204,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label202.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox102.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox102.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label202.BackColor = Color.Red
                     Label202.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label202.BackColor = Color.Yellow
                 Else
                     Label202.BackColor = Color.LightCyan
@@ -222,11 +222,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label203.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox103.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox103.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label203.BackColor = Color.Red
                     Label203.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label203.BackColor = Color.Yellow
                 Else
                     Label203.BackColor = Color.LightCyan
@@ -240,11 +240,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label204.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox104.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox104.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label204.BackColor = Color.Red
                     Label204.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label204.BackColor = Color.Yellow
                 Else
                     Label204.BackColor = Color.LightCyan
@@ -258,11 +258,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label205.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox105.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox105.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label205.BackColor = Color.Red
                     Label205.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label205.BackColor = Color.Yellow
                 Else
                     Label205.BackColor = Color.LightCyan
@@ -276,11 +276,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label206.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox106.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox106.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label206.BackColor = Color.Red
                     Label206.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label206.BackColor = Color.Yellow
                 Else
                     Label206.BackColor = Color.LightCyan
@@ -294,11 +294,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label207.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox107.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox107.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label207.BackColor = Color.Red
                     Label207.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label207.BackColor = Color.Yellow
                 Else
                     Label207.BackColor = Color.LightCyan
@@ -312,11 +312,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label208.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox108.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox108.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label208.BackColor = Color.Red
                     Label208.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label208.BackColor = Color.Yellow
                 Else
                     Label208.BackColor = Color.LightCyan
@@ -330,11 +330,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label209.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox109.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox109.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label209.BackColor = Color.Red
                     Label209.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label209.BackColor = Color.Yellow
                 Else
                     Label209.BackColor = Color.LightCyan
@@ -348,11 +348,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label210.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox110.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox110.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label210.BackColor = Color.Red
                     Label210.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label210.BackColor = Color.Yellow
                 Else
                     Label210.BackColor = Color.LightCyan
@@ -366,11 +366,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label211.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox111.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox111.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label211.BackColor = Color.Red
                     Label211.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label211.BackColor = Color.Yellow
                 Else
                     Label211.BackColor = Color.LightCyan
@@ -384,11 +384,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label212.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox112.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox112.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label212.BackColor = Color.Red
                     Label212.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label212.BackColor = Color.Yellow
                 Else
                     Label212.BackColor = Color.LightCyan
@@ -402,11 +402,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label213.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox113.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox113.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label213.BackColor = Color.Red
                     Label213.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label213.BackColor = Color.Yellow
                 Else
                     Label213.BackColor = Color.LightCyan
@@ -420,11 +420,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label214.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox114.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox114.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label214.BackColor = Color.Red
                     Label214.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label214.BackColor = Color.Yellow
                 Else
                     Label214.BackColor = Color.LightCyan
@@ -438,11 +438,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label215.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox115.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox115.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label215.BackColor = Color.Red
                     Label215.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label215.BackColor = Color.Yellow
                 Else
                     Label215.BackColor = Color.LightCyan
@@ -456,11 +456,11 @@ Partial Public Class Form1
             If TextBox8.Text = "" Then
                 Label216.BackColor = SystemColors.Control
             Else
-                Dim aryText As String() = TextBox116.Text.Split(",") 'お薬カテゴリ
-                If Text0.ToString.Contains("、" & aryText(2) & "、") Then
+                Dim slotFields As String() = TextBox116.Text.Split(",") 'お薬カテゴリ
+                If notCombinedCategories.Contains("、" & slotFields(2) & "、") Then
                     Label216.BackColor = Color.Red
                     Label216.ForeColor = Color.White
-                ElseIf Text1.ToString.Contains("、" & aryText(2) & "、") Then
+                ElseIf careCategories.Contains("、" & slotFields(2) & "、") Then
                     Label216.BackColor = Color.Yellow
                 Else
                     Label216.BackColor = Color.LightCyan
@@ -524,7 +524,7 @@ Partial Public Class Form1
     ''' medicine shown in TextBox2.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim aryText0() As String = TextBox100.Text.Split("@")
+        Dim recordFields() As String = TextBox100.Text.Split("@")
         For i = 1 To 16
             Dim slot As Label = Panel1.Controls("Label" & (100 + i))
             slot.ForeColor = Color.Black
@@ -534,10 +534,10 @@ Partial Public Class Form1
                 slot.BackColor = SystemColors.Control
             Else
                 Dim category As String = "、" & Controls("TextBox" & (100 + i)).Text.Split(",")(2) & "、"
-                If ("、" & aryText0(5) & "、").Contains(category) Then
+                If ("、" & recordFields(5) & "、").Contains(category) Then
                     slot.BackColor = Color.Red
                     slot.ForeColor = Color.White
-                ElseIf ("、" & aryText0(6) & "、").Contains(category) Then
+                ElseIf ("、" & recordFields(6) & "、").Contains(category) Then
                     slot.BackColor = Color.Yellow
                 Else
                     slot.BackColor = Color.LightCyan
