@@ -279,13 +279,13 @@ Partial Public Class Form1
                     ' Each step compares the 6 characters starting at j - 6, so for a text of
                     ' length 20 the windows start at 0 through 14.
                     For j = 6 To RichTextBox3.TextLength
-                        If RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用禁忌】" Then
+                        If RichTextBox3.Text.Substring(j - 6, 6) = "【併用禁忌】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Red
-                        ElseIf RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用注意】" Then
+                        ElseIf RichTextBox3.Text.Substring(j - 6, 6) = "【併用注意】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Blue
-                        ElseIf RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【外科的処置" Then
+                        ElseIf RichTextBox3.Text.Substring(j - 6, 6) = "【外科的処置" Then
                             ' This marker is matched on its first 6 characters, but 9 characters
                             ' are coloured.
                             RichTextBox3.Select(j - 6, 9)
@@ -346,13 +346,13 @@ Partial Public Class Form1
                 RichTextBox3.ForeColor = Color.Black
                 If RichTextBox3.TextLength > 5 Then
                     For j = 6 To RichTextBox3.TextLength
-                        If RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用禁忌】" Then
+                        If RichTextBox3.Text.Substring(j - 6, 6) = "【併用禁忌】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Red
-                        ElseIf RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【併用注意】" Then
+                        ElseIf RichTextBox3.Text.Substring(j - 6, 6) = "【併用注意】" Then
                             RichTextBox3.Select(j - 6, 6)
                             RichTextBox3.SelectionColor = Color.Blue
-                        ElseIf RichTextBox3.Text.ToString.Substring(j - 6, 6) = "【外科的処置" Then
+                        ElseIf RichTextBox3.Text.Substring(j - 6, 6) = "【外科的処置" Then
                             RichTextBox3.Select(j - 6, 9)
                             RichTextBox3.SelectionColor = Color.Red
                         End If
