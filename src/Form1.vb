@@ -2,12 +2,13 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This box only controls colouring: when it is empty, categories are not compared at all.
+    ''' This box shows the selected medicine's name; when it is empty, categories are not compared
+    ''' at all.
     ''' </summary>
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     ''' <summary>
-    ''' This holds the patient memo. Its "@"-separated fields 5 and 6 are "、"-separated category
-    ''' lists, and the first list takes priority over the second.
+    ''' This holds the memo, the data record of the medicine on show. Its "@"-separated fields 5
+    ''' and 6 are "、"-separated category lists, and the first list takes priority over the second.
     ''' </summary>
     Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox116 As System.Windows.Forms.TextBox
